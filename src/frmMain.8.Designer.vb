@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtRoad_SLevelL4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Suf3 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_SLevelH3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_SLevelL3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Pool5 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_BLevelH5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_BLevelL5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Pool4 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_BLevelH4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_BLevelL4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Pool3 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_BLevelH3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_BLevelL3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Pool2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_BLevelH2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_BLevelL2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents pbRoad_Pool1 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_BLevelH1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_Bad_App As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents txtRoad_BLevelL1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Good5 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_GLevelH5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_GLevelL5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Good4 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_GLevelH4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_GLevelL4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Good3 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_GLevelH3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_GLevelL3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Good2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_GLevelH2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_GLevelL2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents pbRoad_Good1 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_GLevelH1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_Good_App As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents txtRoad_GLevelL1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Best5 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_ELevelH5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_ELevelL5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Best4 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_ELevelH4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRoad_ELevelL4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pbRoad_Best3 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtRoad_ELevelH3 As System.Windows.Forms.NumericUpDown
+End Class
