@@ -4,7 +4,7 @@ Partial Public Class frmMain
 #Region "精灵资料"
 #Region "道路资料"
     Private Sub ParseRoadDataTControl(ByRef index As Integer, ByRef rData As CRoadData)
-        rIniting = False
+        rIniting = True
         Dim rs As New Resources.ResourceManager("ROMEditor.Editor", System.Reflection.Assembly.GetExecutingAssembly)
 
         ' AppPer of each of the five tables is shown before its slots.
@@ -130,7 +130,7 @@ Partial Public Class frmMain
         pbRoad_Best3.Image = CType(rs.GetObject("PM_" + CTranslator.ExpandStr(rData.fish_good.ID(2).ToString, "0", 3)), Image)
         pbRoad_Best4.Image = CType(rs.GetObject("PM_" + CTranslator.ExpandStr(rData.fish_good.ID(3).ToString, "0", 3)), Image)
         pbRoad_Best5.Image = CType(rs.GetObject("PM_" + CTranslator.ExpandStr(rData.fish_good.ID(4).ToString, "0", 3)), Image)
-        pIniting = False
+        rIniting = False
     End Sub
 #End Region
 

@@ -76,23 +76,4 @@ Partial Public Class frmMain
   Public rom As CROM
   ''<summary>各种数据</summary>
 
-  Private rIndex As Integer
-  Private uIndex As Integer
-  Private sIndex As Integer
-  Private iIndex As Integer
-  Private fIndex As Integer
-  Private oIndex As Integer
-
-  ' Initing flags
-  ''' <summary>
-  ''' Each flag defaults to False. The letter prefixes repeat those of the index fields above, one
-  ''' flag per table.
-  ''' </summary>
-  Private rIniting As Boolean
-  Private uIniting As Boolean
-  Private sIniting As Boolean
-  Private iIniting As Boolean
-  Private fIniting As Boolean
-  Private oIniting As Boolean
-
 End Class
