@@ -154,6 +154,7 @@ Partial Public Class frmMain
         ' matching SelectedIndex = Item50 / Item5.
         cbItem50.Items.Add("无")
         cbItem5.Items.Add("无")
+        lstItems.Items.Clear()
         For i As Integer = 1 To 464
             cbItem50.Items.Add(rmMain.GetString("Items_CName_" & i.ToString))
             cbItem5.Items.Add(rmMain.GetString("Items_CName_" & i.ToString))
@@ -205,6 +206,7 @@ Partial Public Class frmMain
 
         ' Items 149..212 are 64 entries, the same count as the 1..64 range GetFriutDataFromROM
         ' accepts.
+        lstFriut.Items.Clear()
         For i As Integer = 149 To 212
             lstFriut.Items.Add(rmMain.GetString("Items_CName_" & i.ToString))
         Next

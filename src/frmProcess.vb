@@ -106,6 +106,6 @@ Public Class frmProcess
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        If isProcessing = False Then Me.Dispose()
+        If isProcessing = False Then Timer1.Enabled = False : Me.Close()
     End Sub
 End Class
