@@ -1,0 +1,126 @@
+Imports System.IO
+
+''' <summary>
+''' Jobs 1, 3, 4 and 6 through the program's windows, as a user drives them, and the file rules every
+''' Save method shares.
+''' </summary>
+Public Class WriteTests
+    Inherits RomTest
+
+    <Fact>
+    Public Sub SavingBacksUpTheRomOrCopiesItAndAnUnknownRomSavesNothing()
+        Dim file As String = NewRom()
+        Dim rom As CROM = Open(file)
+        Dim s As New CSkillData With {.Power = 90}
+        Assert.True(rom.SaveSkillData(New CSkillData() {s}))
+        Assert.Equal(Bytes(file, 0, 112), Bytes(rom.SaveFile, 0, 112))
+        Assert.Equal(New FileInfo(file).Length, New FileInfo(rom.SaveFile).Length)
+
+        rom.SaveFile = file
+        s.Power = 95
+        Assert.True(rom.SaveSkillData(New CSkillData() {s}))
+        Dim backup As String = Assert.Single(Directory.GetFiles(Dir, Path.GetFileName(file) & ".*.bak"))
+        Dim before As CSkillData = Nothing, after As CSkillData = Nothing
+        Open(backup).GetSkillData(1, before)
+        rom.GetSkillData(1, after)
+        Assert.Equal({0, 95}, {before.Power, after.Power})
+
+        Dim unknown As New CROM(NewRom(68, 80))
+        unknown.GetRomInfo()
+        unknown.SaveFile = Path.Combine(Dir, "never.nds")
+        Assert.False(unknown.SavePMData(New CPMData() {New CPMData}))
+        Assert.False(IO.File.Exists(unknown.SaveFile))
+    End Sub
+
+    <Fact>
+    Public Sub SplashCountsDownThenHandsOn()
+        Dim splash As New frmSplash
+        splash.Show()
+        Pump(Function() splash.btnChange.Visible)
+        splash.btnChange.PerformClick()
+        Assert.True(splash.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub WriteSavesEveryTableOrTheCurrentPage()
+        Dim main As frmMain = OpenInEditor(NewRom())
+        main.lstPMs.SelectedIndex = 0
+        main.txtZZHP.Value = 99
+        main.tcMain.SelectedIndex = 4
+        main.lstItems.SelectedIndex = 1
+        main.txtItem_Price.Value = 1234
+        main.txtSavePath.Text = Path.Combine(Dir, "all.nds")
+        Pump(Function() main.btnWrite.Enabled)
+        main.btnWrite.PerformClick()
+        Dim p As CPMData = Nothing, item As CItemData = Nothing
+        Dim saved As CROM = Open(main.txtSavePath.Text)
+        saved.GetPMData(1, p)
+        saved.GetItemData(2, item)
+        Assert.Equal({99, 1234}, {CInt(p.ZZHP), item.price})
+
+        main.rbBuffer.Checked = True
+        main.txtSavePath.Text = Path.Combine(Dir, "page.nds")
+        main.btnWrite.PerformClick()
+        saved = Open(main.txtSavePath.Text)
+        saved.GetPMData(1, p)
+        saved.GetItemData(2, item)
+        Assert.Equal({0, 1234}, {CInt(p.ZZHP), item.price})
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CloseDropsEveryCachedTable()
+        Dim main As frmMain = OpenInEditor(NewRom())
+        main.lstPMs.SelectedIndex = 2
+        main.tcMain.SelectedIndex = 4
+        main.lstItems.SelectedIndex = 0
+        Assert.NotNull(main.pData(2))
+        Assert.NotNull(main.iData(0))
+        Pump(Function() main.btnClose.Enabled)
+        main.btnClose.PerformClick()
+        Assert.Null(main.pData(2))
+        Assert.Null(main.iData(0))
+        Pump(Function() main.btnOpen.Enabled)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MachineDialogSetsTheCreaturesFlags()
+        Dim p As New CPMData
+        p.pMachine(1) = True
+        Dim dialog As New frmMachine With {.ba = p.pMachine, .PMName = "No.1"}
+        dialog.Show()
+        Assert.Equal(100, dialog.lstMachine.Items.Count)
+        Assert.True(dialog.lstMachine.GetItemChecked(1))
+        dialog.lstMachine.SetItemChecked(1, False)
+        dialog.lstMachine.SetItemChecked(99, True)
+        dialog.btnOK.PerformClick()
+        Assert.False(p.pMachine(1))
+        Assert.True(p.pMachine(99))
+        dialog.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The main window with file open, as a user opens it: path typed, Open pressed.
+    ''' </summary>
+    Private Function OpenInEditor(ByVal file As String) As frmMain
+        Dim main As New frmMain
+        main.Show()
+        main.txtROMPath.Text = file
+        main.btnOpen.PerformClick()
+        Assert.Equal(1, main.rom.ROMType)
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Lets the window's timers run until done is True, for at most ten seconds.
+    ''' </summary>
+    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
+        Dim until As Date = Date.Now.AddSeconds(10)
+        While Not done() And Date.Now < until
+            Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Assert.True(done())
+    End Sub
+End Class
