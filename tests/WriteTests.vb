@@ -47,7 +47,7 @@ Public Class WriteTests
         main.lstPMs.SelectedIndex = 0
         main.txtZZHP.Value = 99
         main.tcMain.SelectedIndex = 4
-        main.lstItems.SelectedIndex = 1
+        main.lstItems.SelectedIndex = main.lstItems.Items.Count - 1
         main.txtItem_Price.Value = 1234
         main.txtSavePath.Text = Path.Combine(Dir, "all.nds")
         Pump(Function() main.btnWrite.Enabled)
@@ -55,7 +55,7 @@ Public Class WriteTests
         Dim p As CPMData = Nothing, item As CItemData = Nothing
         Dim saved As CROM = Open(main.txtSavePath.Text)
         saved.GetPMData(1, p)
-        saved.GetItemData(2, item)
+        saved.GetItemData(464, item)
         Assert.Equal({99, 1234}, {CInt(p.ZZHP), item.price})
 
         main.rbBuffer.Checked = True
@@ -63,7 +63,7 @@ Public Class WriteTests
         main.btnWrite.PerformClick()
         saved = Open(main.txtSavePath.Text)
         saved.GetPMData(1, p)
-        saved.GetItemData(2, item)
+        saved.GetItemData(464, item)
         Assert.Equal({0, 1234}, {CInt(p.ZZHP), item.price})
         main.Dispose()
     End Sub
@@ -85,19 +85,35 @@ Public Class WriteTests
     End Sub
 
     <Fact>
-    Public Sub MachineDialogSetsTheCreaturesFlags()
-        Dim p As New CPMData
-        p.pMachine(1) = True
-        Dim dialog As New frmMachine With {.ba = p.pMachine, .PMName = "No.1"}
-        dialog.Show()
-        Assert.Equal(100, dialog.lstMachine.Items.Count)
-        Assert.True(dialog.lstMachine.GetItemChecked(1))
-        dialog.lstMachine.SetItemChecked(1, False)
-        dialog.lstMachine.SetItemChecked(99, True)
-        dialog.btnOK.PerformClick()
-        Assert.False(p.pMachine(1))
-        Assert.True(p.pMachine(99))
-        dialog.Dispose()
+    Public Sub AreaEditsReachTheAreaAndLeaveTheCreaturePageGuarded()
+        Dim main As frmMain = OpenInEditor(NewRom())
+        main.tcMain.SelectedIndex = 1
+        main.lstRoad.SelectedIndex = 0
+        main.txtRoad_Grass_App.Value = 30
+        main.txtRoadHigh_Level1.Value = 12
+        Assert.Equal({30, 12}, {main.roadData(0).grass.AppPer, main.roadData(0).grass.Level(0)})
+        ' No creature is picked, so a change on the creature page writes nowhere.
+        main.tcMain.SelectedIndex = 0
+        main.cbAttrib1.SelectedIndex = 3
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MachineDialogSetsTheCreaturesFlagsEachTimeItOpens()
+        Dim main As frmMain = OpenInEditor(NewRom())
+        main.lstPMs.SelectedIndex = 0
+        For Each flag As Boolean In {True, False}
+            ' Runs inside the dialog's modal loop: tick or untick TM10, then OK.
+            main.BeginInvoke(New Action(Sub()
+                                            Dim dialog As frmMachine = Windows.Forms.Application.OpenForms.OfType(Of frmMachine)().Single()
+                                            Assert.Equal(100, dialog.lstMachine.Items.Count)
+                                            dialog.lstMachine.SetItemChecked(9, flag)
+                                            dialog.btnOK.PerformClick()
+                                        End Sub))
+            main.rbMachine.PerformClick()
+            Assert.Equal(flag, main.pData(0).pMachine(9))
+        Next
+        main.Dispose()
     End Sub
 
     ''' <summary>
