@@ -49,22 +49,23 @@ Public Class WriteTests
         main.tcMain.SelectedIndex = 4
         main.lstItems.SelectedIndex = main.lstItems.Items.Count - 1
         main.txtItem_Price.Value = 1234
+        ' Creature 1's HP and item 464's price as written to file.
+        Dim written = Function(file As String) As Integer()
+                          Dim p As CPMData = Nothing, item As CItemData = Nothing
+                          Dim saved As CROM = Open(file)
+                          saved.GetPMData(1, p)
+                          saved.GetItemData(464, item)
+                          Return {p.ZZHP, item.price}
+                      End Function
         main.txtSavePath.Text = Path.Combine(Dir, "all.nds")
         Pump(Function() main.btnWrite.Enabled)
         main.btnWrite.PerformClick()
-        Dim p As CPMData = Nothing, item As CItemData = Nothing
-        Dim saved As CROM = Open(main.txtSavePath.Text)
-        saved.GetPMData(1, p)
-        saved.GetItemData(464, item)
-        Assert.Equal({99, 1234}, {CInt(p.ZZHP), item.price})
+        Assert.Equal({99, 1234}, written(main.txtSavePath.Text))
 
         main.rbBuffer.Checked = True
         main.txtSavePath.Text = Path.Combine(Dir, "page.nds")
         main.btnWrite.PerformClick()
-        saved = Open(main.txtSavePath.Text)
-        saved.GetPMData(1, p)
-        saved.GetItemData(464, item)
-        Assert.Equal({0, 1234}, {CInt(p.ZZHP), item.price})
+        Assert.Equal({0, 1234}, written(main.txtSavePath.Text))
         main.Dispose()
     End Sub
 
