@@ -11,7 +11,7 @@ Public Class frmProcess
     End Sub
     ''' <summary>
     ''' Runs on the UI thread until every save returns. isProcessing stays True throughout, so a
-    ''' tick pumped while a failure MsgBox is open cannot dispose the form mid-save.
+    ''' tick pumped while a failure MsgBox is open cannot close the form mid-save.
     ''' </summary>
     Public Sub Start()
         isProcessing = True
@@ -43,7 +43,7 @@ Public Class frmProcess
         isProcessing = False
     End Sub
     Private Sub OnSavePMData(Optional ByVal bJump As Boolean = False)
-        ' Arms the 10 ms timer that disposes the dialog once Start clears isProcessing.
+        ' Arms the 10 ms timer that closes the dialog once Start clears isProcessing.
         Timer1.Enabled = True
         If mainFrm.rom.SavePMData(mainFrm.pData, Me, bJump) = False Then
             ' The labMessage text is appended to the box as failure detail.
