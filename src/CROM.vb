@@ -149,7 +149,7 @@ Public Class CROM
     Public Function GetRomInfo() As Boolean
         If IO.File.Exists(rfile) = False Then Return False
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open)
+            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.Read, FileShare.Read)
             Dim Buff(111) As Byte
             fs.Read(Buff, 0, Buff.Length)
             fs.Close()
@@ -285,11 +285,12 @@ Public Class CROM
         End If
         ' The copy steps above sit outside the Try. Their exceptions reach the caller instead of
         ' returning False.
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
             ' Both streams allow shared ReadWrite, so they can both be open when rfile and dfile
             ' are the same file. Reads always come from rfile and writes always go to dfile.
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) '定义filestream
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) '定义filestream
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff(42) As Byte
             Dim index As Integer, i As Integer, j As Integer, t As Byte
             '定义2个filestream一个读取，一个写入
@@ -352,6 +353,8 @@ Public Class CROM
             Return True
         Catch ex As Exception
             '错误处理
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -467,9 +470,10 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) '定义filestream读取
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) '定义filestream写入
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) '定义filestream读取
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) '定义filestream写入
             Dim Buff(7) As Byte
             Dim index As Integer, i As Integer, j As Integer
             ShowMessage(frmProc, "写入分布率数据", "")
@@ -562,6 +566,8 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -616,8 +622,9 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite), fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite) : fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff(5) As Byte
             Dim index As Integer, j As Integer, k As Integer
             '---FileStream类的Write方法---
@@ -661,6 +668,8 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -736,9 +745,10 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff() As Byte, len As Integer
             Dim index As Integer, i As Integer
             fs.Seek(Offset_Vector.PM_Skill_offset(sROMType - 1), IO.SeekOrigin.Begin)
@@ -753,10 +763,10 @@ Public Class CROM
                 len = (sData(index).no + 2) * 2
                 If len Mod 4 > 0 Then len += 2
                 ReDim Buff(len - 1)
-                DBYTE(0, Buff(Buff.Length - 2), Buff(Buff.Length - 1))
-                ' Reading the same length from the source keeps fs level with fs2. It also leaves
-                ' the padding bytes as the source had them.
+                ' Reading the same length from the source keeps fs level with fs2. The padding
+                ' bytes are then cleared to zero.
                 fs.Read(Buff, 0, Buff.Length)
+                DBYTE(0, Buff(Buff.Length - 2), Buff(Buff.Length - 1))
                 With sData(index)
                     For i = 0 To sData(index).no
                         Buff(i * 2) = sData(index).SkillID(i) Mod 256
@@ -779,6 +789,8 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -855,9 +867,10 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff() As Byte
             Dim index As Integer, j As Integer
             fs.Seek(Offset_Vector.PM_Inherit_offset(sROMType - 1), IO.SeekOrigin.Begin)
@@ -880,11 +893,14 @@ Public Class CROM
                         Buff(j * 2) = sData(index).SkillID(j - 1) Mod 256
                         Buff(j * 2 + 1) = Math.Floor(sData(index).SkillID(j - 1) / 256)
                     Next
-                    ' No 65535 word is written here. The reader stops at whatever 65535 word it
-                    ' next meets in the file after the last block.
+                    ' No 65535 word is written here. A single one is written after the loop,
+                    ' right behind the last block.
                     fs2.Write(Buff, 0, Buff.Length)
                 End With
             Next
+            Buff = New Byte(1) {}
+            DBYTE(65535, Buff(0), Buff(1))
+            fs2.Write(Buff, 0, Buff.Length)
             '读写成功，关闭流对象
             fs.Close()
             fs.Dispose()
@@ -893,6 +909,8 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -954,9 +972,10 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff(15) As Byte
             Dim index As Integer
             ShowMessage(frmProc, "写入技能数据", "")
@@ -993,6 +1012,8 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -1039,10 +1060,11 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs2 As FileStream = Nothing
         Try
             ' Only dfile is opened. Each 36-byte record is rebuilt entirely by pop, with nothing
             ' read back from the source.
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff(35) As Byte
             Dim index As Integer, i As Integer, j As Integer, t As Byte
             ShowMessage(frmProc, "写入道具数据", "")
@@ -1062,6 +1084,7 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -1122,9 +1145,10 @@ Public Class CROM
                 IO.File.Copy(rfile, dfile)
             End If
         End If
+        Dim fs As FileStream = Nothing, fs2 As FileStream = Nothing
         Try
-            Dim fs As New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs = New FileStream(rfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff(11) As Byte
             Dim index As Integer
             ShowMessage(frmProc, "写入果实数据", "")
@@ -1158,6 +1182,8 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
@@ -1227,8 +1253,11 @@ Public Class CROM
                 offset = Offset_Vector.Other_IniPic_Offset(sROMType - 1)
                 sLen = 2 * 4 * 3
         End Select
+        ' The English editions hold no such table (offset 0), so nothing is written for them.
+        If offset = 0 And sLen > 0 Then Return True
+        Dim fs2 As FileStream = Nothing
         Try
-            Dim fs2 As New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
+            fs2 = New FileStream(dfile, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite)
             Dim Buff() As Byte
             Dim index As Integer, j As Integer, k As Integer
             ShowMessage(frmProc, "写入其它数据" & type.ToString, "")
@@ -1250,6 +1279,7 @@ Public Class CROM
             ShowMessage(frmProc, "后期处理", "操作中")
             Return True
         Catch ex As Exception
+            If fs2 IsNot Nothing Then fs2.Close()
             ShowMessage(frmProc, "错误处理", "信息 [" & ex.Message & "]")
             Return False
         End Try
