@@ -32,8 +32,8 @@ Public Class CUpgradeData
 
     ''' <summary>
     ''' start is a 1-based creature number from 1 to 493. The visit flags live in the udatas copies,
-    ''' so uData's own flags stay untouched. Returns True when an already visited entry is seen
-    ''' again.
+    ''' so uData's own flags stay untouched. Returns True when an entry on the current search path
+    ''' is seen again.
     ''' </summary>
     Public Shared Function CheckCircle(ByVal start As Integer, ByRef uData() As CUpgradeData, ByRef rom As CROM, Optional ByVal udatas() As CUpgradeData = Nothing) As Boolean
         Dim bReturn As Boolean = False
@@ -52,6 +52,7 @@ Public Class CUpgradeData
         For i As Integer = 0 To 6
             If udatas(start).items(i).bSearched Then
                 bReturn = True
+                i = 7
             ElseIf Not udatas(start).items(i).toPM = 0 Then
 
                 udatas(start).items(i).bSearched = True
@@ -63,6 +64,9 @@ Public Class CUpgradeData
             Else
                 udatas(start).items(i).bSearched = True
             End If
+        Next
+        For i As Integer = 0 To 6
+            udatas(start).items(i).bSearched = False
         Next
         Return bReturn
     End Function
