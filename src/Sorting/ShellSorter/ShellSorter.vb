@@ -19,10 +19,10 @@ Namespace Sorting.ShellSorter
 			lo = 1
 			' CInt rounds: 50 items give 50 / 9 = 5.56, so hi is 6.
 			hi = CInt(list.Length / 9)
-			For h = lo To hi Step 3 * x
+			For h = lo To hi Step 3
 			Next h
 
-			For h = h To 1 Step -h / 3 * 2
+			For h = h To 1 Step -3
 				' x and y are 1-based positions, hence every index subtracts 1; with h = 1 this is
 				' plain insertion sort.
 				For x = h + 1 To list.Length Step h
