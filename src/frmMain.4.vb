@@ -67,6 +67,7 @@ Partial Public Class frmMain
         While rrx.MoveNext()
             wr.AddResource(rrx.Key, rrx.Value)
         End While
+        rr.Close()
         ' IDs 1 to 464 inclusive, two entries each: 928 keys besides the copied ones.
         For i As Integer = 1 To 464
             Dim command As OleDb.OleDbCommand = New OleDb.OleDbCommand("Select * From [NewItem] Where ID=?", cn)
@@ -94,6 +95,7 @@ Partial Public Class frmMain
         While rrx.MoveNext()
             wr.AddResource(rrx.Key, rrx.Value)
         End While
+        rr.Close()
         ' IDs 0 to 276 inclusive, 277 keys. IDs with no row get the fixed placeholder text.
         For i As Integer = 0 To 276
             Dim command As OleDb.OleDbCommand = New OleDb.OleDbCommand("Select Affect From [Affects] Where ID=?", cn)
@@ -118,23 +120,26 @@ Partial Public Class frmMain
         While rrx.MoveNext()
             wr.AddResource(rrx.Key, rrx.Value)
         End While
+        rr.Close()
         Dim i As Integer = 0
         ' File number 1 is fixed, so this fails if number 1 is already open.
         FileOpen(1, "xx.txt", OpenMode.Input)
-        Dim x() As String
-        Do While Not EOF(1)
-            ' Each line splits on single spaces. A line without a space has no x(1) and throws. A
-            ' doubled space makes x(1) empty, so the value is "".
-            x = Split(LineInput(1), " ")
-            ' Val reads the leading number and ignores the rest: "012 abc" gives key "Type_12"
-            ' with value "abc". A non-numeric first field gives "Type_0".
-            wr.AddResource("Type_" & Val(x(0)).ToString, Trim(x(1)))
-            i += 1
-        Loop
-
-        ' The file is closed before Generate, so an exception in Generate leaves no file handle
-        ' open.
-        FileClose(1)
+        Try
+            Dim x() As String
+            Do While Not EOF(1)
+                ' Each line splits on single spaces. A line without a space has no x(1) and throws. A
+                ' doubled space makes x(1) empty, so the value is "".
+                x = Split(LineInput(1), " ")
+                ' Val reads the leading number and ignores the rest: "012 abc" gives key "Type_12"
+                ' with value "abc". A non-numeric first field gives "Type_0".
+                wr.AddResource("Type_" & Val(x(0)).ToString, Trim(x(1)))
+                i += 1
+            Loop
+        Finally
+            ' The file is closed before Generate, so an exception in Generate leaves no file handle
+            ' open.
+            FileClose(1)
+        End Try
         wr.Generate()
         wr.Close()
     End Sub
