@@ -17,19 +17,23 @@ Partial Public Class frmMain
         While resuenm.MoveNext
             writer.AddResource(resuenm.Key, resuenm.Value)
         End While
+        reader.Close()
         FileOpen(1, "Skill.txt", OpenMode.Input)
         Dim str() As String
-        While Not EOF(1)
-            str = Split(LineInput(1), " ")
-            ' Each Skill.txt line is split on single spaces. Field 0 is the number and field 3 the
-            ' Japanese name, so a line with fewer than four fields throws. Val drops leading
-            ' zeros, so "007" gives the key "Skill_JName_7".
-            writer.AddResource("Skill_JName_" & Val(str(0)).ToString, Trim(str(3)))
-        End While
-        FileClose(1)
-        ' Generate writes the whole file in one go; nothing is on disk until this call.
-        writer.Generate()
-        writer.Close()
+        Try
+            While Not EOF(1)
+                str = Split(LineInput(1), " ")
+                ' Each Skill.txt line is split on single spaces. Field 0 is the number and field 3 the
+                ' Japanese name, so a line with fewer than four fields throws. Val drops leading
+                ' zeros, so "007" gives the key "Skill_JName_7".
+                writer.AddResource("Skill_JName_" & Val(str(0)).ToString, Trim(str(3)))
+            End While
+            ' Generate writes the whole file in one go; nothing is on disk until this call.
+            writer.Generate()
+        Finally
+            FileClose(1)
+            writer.Close()
+        End Try
     End Sub
 
     '行列式测试
@@ -40,11 +44,12 @@ Partial Public Class frmMain
         Dim no As Integer = 0
         Do
             no += 1
-            filer.Read(buff, 0, 44)
+            If filer.Read(buff, 0, 44) = 0 Then Exit Do
             If no = 386 Then
                 no = 386
             End If
         Loop
+        filer.Close()
     End Sub
 
     '图片加载测试
