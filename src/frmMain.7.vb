@@ -11,7 +11,7 @@ Partial Public Class frmMain
         ' Names are read from keys "PM_CName_1" through "PM_CName_493", with the same numbering
         ' for the JName and EName keys.
         Dim rResMan As New ResourceManager("ROMEditor.Editor", System.Reflection.Assembly.GetExecutingAssembly())
-        Dim iResult As Integer = 0
+        Dim iResult As Integer = -1
 
         cmMenu.Items.Clear()
         btnRoad_Search.Enabled = False
@@ -119,7 +119,7 @@ Partial Public Class frmMain
 
 
         '找到多个精灵，显示菜单，由用户选择
-        Dim pms() As String = Split(btnRoad_Search.Tag, "|")
+        Dim pms() As String = Split(btnRoad_Search.Tag & "|", "|")
 
         ' Tag holds the last mouse position over the button as "X|Y", written by
         ' btnRoad_Search_MouseMove. The menu opens 5 pixels right of and below that point, so
