@@ -56,6 +56,11 @@ Public Class TableTests
         chain(0).items(0).toPM = 2
         chain(1).items(0).toPM = 3
         Assert.False(CUpgradeData.CheckCircle(1, chain, rom))
+        ' Two ways to one creature are no loop.
+        chain(0).items(1).toPM = 2
+        Assert.False(CUpgradeData.CheckCircle(1, chain, rom))
+        ' The loop closes on creature 1, whose second way goes elsewhere.
+        chain(0).items(1).toPM = 3
         chain(1).items(0).toPM = 1
         Assert.True(CUpgradeData.CheckCircle(1, chain, rom))
         Assert.False(chain(0).items(0).bSearched)
@@ -96,6 +101,25 @@ Public Class TableTests
         Assert.Equal({12}, inh(1).SkillID)
         Assert.Equal(Words({512 + 10, 65535}), Bytes(rom.SaveFile, Level_Offset + 12, 4))
         Assert.Equal(Words({20002, 12, 65535}), Bytes(rom.SaveFile, Egg_Offset + 6, 6))
+    End Sub
+
+    <Fact>
+    Public Sub LevelListsThatShrinkAndGrowLeaveTheNextListWhole()
+        Const Level_Offset As Integer = &H1C7D7E0
+        Dim file As String = NewRom()
+        ' Species 1 learns four moves, species 2 and 3 one each.
+        Put(file, Level_Offset, Words({512 + 33, 2560 + 300, 4608 + 45, 6656 + 7, 65535, 0, 512 + 10, 65535, 512 + 20, 65535}))
+        Dim rom As CROM = Open(file)
+        Dim lev(2) As CPMSkills
+        rom.GetPMSkillData(lev)
+        Assert.Equal(2, lev(0).drop(3, True))
+        Assert.Equal(2, lev(1).push(7, 45, True))
+        Assert.True(rom.SavePMSkillData(lev))
+
+        Open(rom.SaveFile).GetPMSkillData(lev)
+        Assert.Equal({33, 300, 45}, lev(0).SkillID)
+        Assert.Equal({10, 45}, lev(1).SkillID)
+        Assert.Equal({20}, lev(2).SkillID)
     End Sub
 
     Private Shared Function Words(ByVal values() As Integer) As Byte()
@@ -173,5 +197,15 @@ Public Class TableTests
         saved.GetOtherData(1, pictures, 1)
         Assert.Equal(387, CTranslator.DOWRD(numbers.buff(8), numbers.buff(9)))
         Assert.Equal(493, CTranslator.DOWRD(pictures.buff(16), pictures.buff(17)))
+    End Sub
+
+    <Fact>
+    Public Sub StartersAreNotWrittenToAnEnglishEdition()
+        Dim file As String = NewRom(68, 69)
+        Dim rom As CROM = Open(file)
+        Dim numbers As New COtherData
+        numbers.push(Enumerable.Repeat(CByte(7), 12).ToArray())
+        Assert.True(rom.SaveOtherData(New COtherData() {numbers}, 0))
+        Assert.Equal(Bytes(file, 0, 112), Bytes(rom.SaveFile, 0, 112))
     End Sub
 End Class

@@ -100,6 +100,27 @@ Public Class WriteTests
     End Sub
 
     <Fact>
+    Public Sub AreaSearchByNameFromTheKeyboardOffersEachMatchAndNothingForNone()
+        Dim main As frmMain = OpenInEditor(NewRom())
+        main.tcMain.SelectedIndex = 1
+        main.lstRoad.SelectedIndex = 0
+        Pump(Function() main.tcMain.Enabled)
+        ' A click on a slot opens the search; the mouse never moves over the search button.
+        GetType(Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.pbRoadHigh_ID1, {EventArgs.Empty})
+        main.rbRoad_CName.Checked = True
+        main.txtRoad_CName.Text = "PM_CName_49"
+        main.btnRoad_Search.PerformClick()
+        Assert.Equal(5, main.cmMenu.Items.Count)
+        main.cmMenu.Items(4).PerformClick()
+        Assert.Equal(492, main.lstRoad_PMs.SelectedIndex)
+        main.txtRoad_CName.Text = "none"
+        main.btnRoad_Search.PerformClick()
+        Assert.False(main.cmMenu.Visible)
+        Assert.True(main.btnRoad_Search.Enabled)
+        main.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub MachineDialogSetsTheCreaturesFlagsEachTimeItOpens()
         Dim main As frmMain = OpenInEditor(NewRom())
         main.lstPMs.SelectedIndex = 0
