@@ -5,6 +5,8 @@
 Public Class TableTests
     Inherits RomTest
 
+    Private Const Level_Offset As Integer = &H1C7D7E0
+
     <Fact>
     Public Sub EncounterAreaRoundTrip()
         Dim rom As CROM = Open(NewRom())
@@ -68,7 +70,7 @@ Public Class TableTests
 
     <Fact>
     Public Sub MoveListsKeepTheirLengthWhenThePointsBalance()
-        Const Level_Offset As Integer = &H1C7D7E0, Egg_Offset As Integer = &H168248
+        Const Egg_Offset As Integer = &H168248
         Dim file As String = NewRom()
         ' Species 1 learns (1, 33), (5, 300), (9, 45), (13, 7), species 2 (1, 10); each word is
         ' level * 512 + move, a list ends with 65535 and is padded to 4 bytes.
@@ -105,7 +107,6 @@ Public Class TableTests
 
     <Fact>
     Public Sub LevelListsThatShrinkAndGrowLeaveTheNextListWhole()
-        Const Level_Offset As Integer = &H1C7D7E0
         Dim file As String = NewRom()
         ' Species 1 learns four moves, species 2 and 3 one each.
         Put(file, Level_Offset, Words({512 + 33, 2560 + 300, 4608 + 45, 6656 + 7, 65535, 0, 512 + 10, 65535, 512 + 20, 65535}))
